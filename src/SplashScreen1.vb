@@ -1,0 +1,30 @@
+Imports System.Reflection
+
+Partial Public NotInheritable Class SplashScreen1
+
+    ''' <summary>
+    ''' The design-time Version text "{0}.{1:00}" pads the minor number to two digits, so version
+    ''' 3.7 shows as "Version 3.07".
+    ''' </summary>
+    Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Set up the dialog text at runtime according to the application's assembly information.  
+
+        'Application title
+        If My.Application.Info.Title <> "" Then
+            ' VB's <> treats a Nothing title as empty, so a missing title also falls back to the
+            ' file name.
+            ApplicationTitle.Text = My.Application.Info.Title
+        Else
+            'If the application title is missing, use the application name, without the extension
+            ApplicationTitle.Text = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
+        End If
+
+        'Format the version information using the text set into the Version control at design time as the
+        '  formatting string.  This allows for effective localization if desired.
+        Version.Text = System.String.Format(Version.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
+
+        'Copyright info
+        Copyright.Text = My.Application.Info.Copyright
+    End Sub
+
+End Class
