@@ -37,9 +37,12 @@ Public Class BSAppConfig
             'To remove from Application Config settings in Debug mode in Visual Studio
             ' - go to your project Settings and correct / remove the value.
             Dim myConfig As Configuration = ConfigurationManager.OpenExeConfiguration(DefaultUserConfig)
-            myConfig.AppSettings.Settings.Remove(sKey)
-            ' Minimal writes only the entries that changed.
-            myConfig.Save(ConfigurationSaveMode.Minimal)
+            ' Saving when no key was removed makes Mono rewrite the file without its appSettings.
+            If myConfig.AppSettings.Settings(sKey) IsNot Nothing Then
+                myConfig.AppSettings.Settings.Remove(sKey)
+                ' Minimal writes only the entries that changed.
+                myConfig.Save(ConfigurationSaveMode.Minimal)
+            End If
         Catch ex As Exception
             Dim myErr As String
             myErr = "BSAppConfig" & "." & "RemoveAppSetting" & "::" & Err.Number & "::" & ex.Message.ToString

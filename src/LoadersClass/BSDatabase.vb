@@ -17,7 +17,7 @@ Public Class BSDatabase
     Public Function sConnect() As String
         Dim sConn As String = ""
 
-        Dim MyRegistry As New BSRegistry
+        Dim MyRegistry As New BSAppConfig
 
         sConn = "Driver={Microsoft Access Driver (*.mdb)};dbq=" &
                 APPLICATION_PATH_DATA & "\" & MyRegistry.DefaultDBName & ";Pwd=YOUR_DB_PASSWORD"

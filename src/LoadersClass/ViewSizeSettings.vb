@@ -9,7 +9,7 @@ Public Class ViewSizeSettings
     ''' Height and width change only when both stored strings are non-empty, so callers should pass
     ''' defaults in. Text that is not numeric makes CLng or CInt throw.
     ''' </summary>
-    Sub LoadView_Configuration_Shotgun_Sheet(ByRef height As Long, ByRef width As Long, location As Point)
+    Sub LoadView_Configuration_Shotgun_Sheet(ByRef height As Long, ByRef width As Long, ByRef location As Point)
         If My.Settings.View_Configuration_Shotgun_Sheet_Width.Length > 0 And My.Settings.View_Configuration_Shotgun_Sheet_Height.Length > 0 Then
             height = CLng(My.Settings.View_Configuration_Shotgun_Sheet_Height)
             width = CLng(My.Settings.View_Configuration_Shotgun_Sheet_Width)
@@ -44,7 +44,7 @@ Public Class ViewSizeSettings
     ''' <summary>
     ''' Follows the same rules as LoadView_Configuration_Shotgun_Sheet.
     ''' </summary>
-    Sub LoadView_Configuration_Sheet(ByRef height As Long, ByRef width As Long, ByVal location As Point)
+    Sub LoadView_Configuration_Sheet(ByRef height As Long, ByRef width As Long, ByRef location As Point)
         If My.Settings.View_Configuration_Sheet_Width.Length > 0 And My.Settings.View_Configuration_Sheet_Height.Length > 0 Then
             height = CLng(My.Settings.View_Configuration_Sheet_Height)
             width = CLng(My.Settings.View_Configuration_Sheet_Width)
@@ -69,7 +69,7 @@ Public Class ViewSizeSettings
     ''' <summary>
     ''' Follows the same rules as LoadView_Configuration_Shotgun_Sheet.
     ''' </summary>
-    Sub LoadBushings_Powder_List(ByRef height As Long, ByRef width As Long, ByVal location As Point)
+    Sub LoadBushings_Powder_List(ByRef height As Long, ByRef width As Long, ByRef location As Point)
         If My.Settings.View_Bushings_Powder_List_Width.Length > 0 And My.Settings.View_Bushings_Powder_List_Height.Length > 0 Then
             height = CLng(My.Settings.View_Bushings_Powder_List_Height)
             width = CLng(My.Settings.View_Bushings_Powder_List_Width)
@@ -94,7 +94,7 @@ Public Class ViewSizeSettings
     ''' <summary>
     ''' Follows the same rules as LoadView_Configuration_Shotgun_Sheet.
     ''' </summary>
-    Sub LoadBushings_Shot_List(ByRef height As Long, ByRef width As Long, ByVal location As Point)
+    Sub LoadBushings_Shot_List(ByRef height As Long, ByRef width As Long, ByRef location As Point)
         If My.Settings.View_Bushings_Shot_List_Width.Length > 0 And My.Settings.View_Bushings_Shot_List_Height.Length > 0 Then
             height = CLng(My.Settings.View_Bushings_Shot_List_Height)
             width = CLng(My.Settings.View_Bushings_Shot_List_Width)

@@ -1,0 +1,13 @@
+Namespace My
+    ' The following events are available for MyApplication:
+    ' Startup: Raised when the application starts, before the startup form is created.
+    ' Shutdown: Raised after all application forms are closed.
+    Partial Friend Class MyApplication
+
+        Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+            Dim AppConfig As New LoadersClass.BSAppConfig
+            AppConfig.UpDateAppDetails()
+        End Sub
+
+    End Class
+End Namespace
