@@ -27,8 +27,9 @@ Namespace LoadersClass
                 cmd = New Odbc.OdbcCommand(strSQL, mydb.Conn)
                 For Each value As Object In values
                     ' ODBC parameters are positional, so the order of values must match the order
-                    ' of the ? markers in the SQL.
-                    cmd.Parameters.AddWithValue("?", value)
+                    ' of the ? markers in the SQL. Replace gives Nothing for an empty element's text,
+                    ' which is sent as an empty string, as ObjectExistsinDB sends it.
+                    cmd.Parameters.AddWithValue("?", If(value, ""))
                 Next
                 cmd.ExecuteNonQuery()
             Finally
@@ -80,7 +81,7 @@ Namespace LoadersClass
                 ' element. It parses using the current culture.
                 weightlbs = CDbl(myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("weightlbs"))))
                 weightgn = CDbl(myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("weightgn"))))
-                Price = CDbl(myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("price"))))
+                Price = CDbl(myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("Price"))))
                 Notes = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("Notes")))
                 ePPP = CDbl(myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("ePPP"))))
 

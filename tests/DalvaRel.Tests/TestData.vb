@@ -1,0 +1,29 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Points the program at a fresh copy of the database that stubs/odbc/setup.sh made from the
+''' shipped schema in the test output's Data folder, with a fresh log beside it.
+''' </summary>
+Module TestData
+
+    Function FreshDatabase() As String
+        Dim sFolder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(sFolder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "MLL.mdb"), Path.Combine(sFolder, "MLL.mdb"))
+        GlobalVars.APPLICATION_PATH_DATA = sFolder
+        GlobalVars.MyLogFile = Path.Combine(sFolder, "test.log")
+        Return sFolder
+    End Function
+
+    Sub Exec(ByVal ParamArray SQL() As String)
+        Dim MyDB As New BSDatabase
+        For Each sSQL As String In SQL
+            MyDB.ConnExec(sSQL)
+        Next
+    End Sub
+
+    Function Logged() As String
+        Return If(File.Exists(GlobalVars.MyLogFile), File.ReadAllText(GlobalVars.MyLogFile), "")
+    End Function
+
+End Module
