@@ -15,8 +15,7 @@ name='Microsoft Access Driver (*.mdb)'
 ini=$(mktemp)
 printf '[%s]\nDescription=Access .mdb stand-in on SQLite\nDriver=%s\nUsageCount=1\n' \
     "$name" "$here/build/libaccessodbc.so" > "$ini"
-sudo_=; [ -w "$(odbcinst -j | sed -n 's/^DRIVERS\.*: //p')" ] || sudo_=sudo
-$sudo_ odbcinst -i -d -r -f "$ini" >/dev/null
+odbcinst -i -d -r -f "$ini" >/dev/null
 rm -f "$ini"
 echo "registered [$name] -> $here/build/libaccessodbc.so"
 
