@@ -462,13 +462,12 @@ Public Class GlobalFunctions
   End Function
 
   ''' <summary>
-  ''' The order matters: "&amp;amp;" is unescaped before quotes are doubled, so "A &amp;amp; B's"
-  ''' becomes "A &amp; B''s", ready for a quoted SQL literal.
+  ''' Undoes FormatForXML's step: "A &amp;amp; B's" becomes "A &amp; B's". Apostrophes stay as they
+  ''' are, since the imports send the result as a parameter.
   ''' </summary>
   Public Function FormatFromXML(ByVal sValue As String) As String
     Dim sReturn As String = ""
     sReturn = Replace(sValue, "&amp;", "&")
-    sReturn = Replace(sReturn, "'", "''")
     Return sReturn
   End Function
 

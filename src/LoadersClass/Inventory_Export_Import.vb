@@ -192,9 +192,9 @@ Namespace LoadersClass
             For i = 0 To nodes.Count - 1
                 Manufacturer = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("Manufacturer")))
                 sName = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("sName")))
-                sCharge = myGlobal.FormatForXML(GetXMLNode(nodes.Item(i).Item("sCharge")))
-                sType = myGlobal.FormatForXML(GetXMLNode(nodes.Item(i).Item("sType")))
-                PowderName = myGlobal.FormatForXML(GetXMLNode(nodes.Item(i).Item("PowderName")))
+                sCharge = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("sCharge")))
+                sType = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("sType")))
+                PowderName = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("PowderName")))
 
                 strSQL = "INSERT INTO List_SG_Bushing_Powder (Manufacturer,sName,sCharge,sType,PowderName,sync_lastupdate) VALUES(?,?,?,?,?,Now())"
                 ' A row is inserted if any one of these four values is missing from its column.
@@ -288,8 +288,8 @@ Namespace LoadersClass
             For i = 0 To nodes.Count - 1
                 Manufacturer = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("Manufacturer")))
                 sName = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("sName")))
-                sCharge = myGlobal.FormatForXML(GetXMLNode(nodes.Item(i).Item("sCharge")))
-                sType = myGlobal.FormatForXML(GetXMLNode(nodes.Item(i).Item("sType")))
+                sCharge = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("sCharge")))
+                sType = myGlobal.FormatFromXML(GetXMLNode(nodes.Item(i).Item("sType")))
 
                 strSQL = "INSERT INTO List_SG_Bushing_Shot (Manufacturer,sName,sCharge,sType,sync_lastupdate) VALUES(?,?,?,?,Now())"
                 ' A row is inserted if Manufacturer, sName or sCharge is missing from its own

@@ -108,9 +108,9 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub XmlText_IsEscapedAndBackReadyForSql()
+    Public Sub XmlText_IsEscapedAndBackAsItWas()
         Assert.Equal("A &amp; B's", MyGlobal.FormatForXML("A & B's"))
-        Assert.Equal("A & B''s", MyGlobal.FormatFromXML("A &amp; B's"))
+        Assert.Equal("A & B's", MyGlobal.FormatFromXML("A &amp; B's"))
     End Sub
 
 End Class
