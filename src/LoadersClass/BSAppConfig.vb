@@ -6,13 +6,13 @@ Namespace LoadersClass
 ''' save failures are logged to GlobalVars.MyLogFile, not thrown.
 ''' </summary>
 Public Class BSAppConfig
-    Private _DefaultDBName As String
+    Private _DefaultDBName As String = "MLL.mdb"
 
     Private _DefaultUserConfig As ConfigurationUserLevel
 
     Public Property DefaultDBName() As String
         Get
-            DefaultDBName = "MLL.mdb"
+            DefaultDBName = _DefaultDBName
         End Get
         Set(value As String)
             _DefaultDBName = value
@@ -25,7 +25,7 @@ Public Class BSAppConfig
     ''' </summary>
     Public Property DefaultUserConfig() As ConfigurationUserLevel
         Get
-            DefaultUserConfig = ConfigurationUserLevel.None
+            DefaultUserConfig = _DefaultUserConfig
         End Get
         Set(value As ConfigurationUserLevel)
             _DefaultUserConfig = value
@@ -58,7 +58,7 @@ Public Class BSAppConfig
             myConfig.Save(ConfigurationSaveMode.Minimal)
 
             'Need to refresh the app.config file first
-            ConfigurationManager.RefreshSection("AppSettings")
+            ConfigurationManager.RefreshSection("appSettings")
         Catch ex As Exception
             Dim myErr As String
             myErr = "BSAppConfig" & "." & "SaveAppSetting" & "::" & Err.Number & "::" & ex.Message.ToString
