@@ -69,6 +69,9 @@ Public Class BSDatabase
             MyFileSystem.LogFile(MyLogFile, sError)
             ' The SQL text is logged too, so the failing statement can be identified.
             MyFileSystem.LogFile(MyLogFile, "ConnExec.strSQL=" & strSQL)
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
+            Conn = Nothing
         End Try
 
 
@@ -92,6 +95,9 @@ Public Class BSDatabase
             Dim sError As String = "MLL.BSDatabase.GetData::" & Err.Number & "::" & ex.Message.ToString & "" & vbLf & "SQL STATEMENT: " & SQL
             MyFileSystem.LogFile(MyLogFile, "GetData.SQL=" & SQL)
             MyFileSystem.LogFile(MyLogFile, sError)
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
+            Conn = Nothing
         End Try
         ' Returns an empty table when anything fails, so callers cannot tell an error from a query
         ' with no rows.
