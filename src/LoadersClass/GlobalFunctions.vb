@@ -268,7 +268,7 @@ Public Class GlobalFunctions
     Dim lngReturn As Long = 0
     Dim sSafeName As String = Replace(sName & "", "'", "''")
     lngReturn = GetID("SELECT ID from List_Calibers where cal='" & sSafeName & "'")
-    If AutoAdd = True Then
+    If AutoAdd = True AndAlso lngReturn = 0 Then
       Dim MyDB As New BSDatabase
       Dim sSQL As String = "INSERT INTO List_Calibers(Cal) VALUES('" & sSafeName & "')"
       ' The ID is looked up again after the insert so the caller gets the ID of the row just
@@ -300,6 +300,7 @@ Public Class GlobalFunctions
       oRS.Close()
       oRS = Nothing
       oCmd = Nothing
+      MyDB.CloseDB()
     Catch ex As Exception
 
       Dim sSub = "LoadersClass.GlobalFunctions"
@@ -338,6 +339,7 @@ Public Class GlobalFunctions
       oRS.Close()
       oRS = Nothing
       oCmd = Nothing
+      MyDB.CloseDB()
     Catch ex As Exception
       Dim sSub = "LoadersClass.GlobalFunctions"
       Dim sFunc = "GetFirearmDetails"
@@ -368,6 +370,7 @@ Public Class GlobalFunctions
       oRS.Close()
       oRS = Nothing
       oCmd = Nothing
+      MyDB.CloseDB()
     Catch ex As Exception
       Dim sSub = "LoadersClass.GlobalFunctions"
       Dim sFunc = "GetFirearmID"
@@ -398,6 +401,7 @@ Public Class GlobalFunctions
       oRS.Close()
       oRS = Nothing
       oCmd = Nothing
+      MyDB.CloseDB()
     Catch ex As Exception
       Dim sSub = "LoadersClass.GlobalFunctions"
       Dim sFunc = "GetGaugeID"
@@ -494,6 +498,7 @@ Public Class GlobalFunctions
       oRS.Close()
       oRS = Nothing
       oCmd = Nothing
+      MyDB.CloseDB()
     Catch ex As Exception
       Dim sSub = "LoadersClass.GlobalFunctions"
       Dim sFunc = "IsSlugConfig"
@@ -524,6 +529,7 @@ Public Class GlobalFunctions
       oRS.Close()
       oRS = Nothing
       oCmd = Nothing
+      MyDB.CloseDB()
     Catch ex As Exception
       Dim sSub = "LoadersClass.GlobalFunctions"
       Dim sFunc = "InSG"
@@ -552,6 +558,7 @@ Public Class GlobalFunctions
       oRS.Close()
       oRS = Nothing
       oCmd = Nothing
+      MyDB.CloseDB()
     Catch ex As Exception
       Dim sSub = "LoadersClass.GlobalFunctions"
       Dim sFunc = "InRP"

@@ -74,6 +74,8 @@ Public Class DatabaseTests
         Dim lID As Long = MyGlobal.GetCaliberID("7mm-08 Rem", True)
         Assert.NotEqual(0L, lID)
         Assert.Equal(lID, MyGlobal.GetCaliberID("7mm-08 Rem"))
+        Assert.Equal(lID, MyGlobal.GetCaliberID("7mm-08 Rem", True))
+        Assert.Equal(1, New BSDatabase().GetData("SELECT ID from List_Calibers").Rows.Count)
         Assert.NotEqual(0L, MyGlobal.GetCaliberID("6.5 Creed'moor", True))
     End Sub
 
