@@ -17,10 +17,10 @@ Public Class BSDatabase
     Public Function sConnect() As String
         Dim sConn As String = ""
 
-        Dim MyRegistry As New BSAppConfig
+        Dim AppConfig As New BSAppConfig
 
         sConn = "Driver={Microsoft Access Driver (*.mdb)};dbq=" &
-                APPLICATION_PATH_DATA & "\" & MyRegistry.DefaultDBName & ";Pwd=YOUR_DB_PASSWORD"
+                APPLICATION_PATH_DATA & "\" & AppConfig.DefaultDBName & ";Pwd=YOUR_DB_PASSWORD"
 
         Return sConn
     End Function
