@@ -457,16 +457,17 @@ Public Class GlobalFunctions
 
 #Region "Misc"
   ''' <summary>
-  ''' Only the ampersand is escaped; FormatFromXML undoes exactly this step.
+  ''' The ampersand and the less-than sign are escaped, so the text can stand in an element. FormatFromXML
+  ''' undoes the ampersand step; the imports read the less-than sign back through InnerText.
   ''' </summary>
   Public Function FormatForXML(ByVal sValue As String) As String
     Dim sReturn As String = ""
-    sReturn = Replace(sValue, "&", "&amp;")
+    sReturn = Replace(Replace(sValue, "&", "&amp;"), "<", "&lt;")
     Return sReturn
   End Function
 
   ''' <summary>
-  ''' Undoes FormatForXML's step: "A &amp;amp; B's" becomes "A &amp; B's". Apostrophes stay as they
+  ''' Undoes FormatForXML's ampersand step: "A &amp;amp; B's" becomes "A &amp; B's". Apostrophes stay as they
   ''' are, since the imports send the result as a parameter.
   ''' </summary>
   Public Function FormatFromXML(ByVal sValue As String) As String

@@ -117,6 +117,7 @@ Namespace LoadersClass
 
                 Dim mydb As New BSDatabase
                 Dim myfile As BSFileSystem
+                Dim myGlobal As New GlobalFunctions
 
                 mydb.ConnectDB()
                 strSQL = "SELECT Manufacturer,Name,weightlbs,weightgn,Price,Notes,ePPP from General_Powder"
@@ -127,14 +128,16 @@ Namespace LoadersClass
                 strSQL = strSQL & "<Inventory>" & myline
 
 
+                ' Each text value is escaped as it is written. For example, "A&B <1" is written as
+                ' "A&amp;B &lt;1", and InnerText reads it back as "A&B <1".
                 While rs.Read
                     strSQL = strSQL & "   <General_Powder>" & myline
-                    strSQL = strSQL & "       <Manufacturer>" & rs("Manufacturer") & "</Manufacturer>" & myline
-                    strSQL = strSQL & "       <Name>" & rs("Name") & "</Name>" & myline
+                    strSQL = strSQL & "       <Manufacturer>" & myGlobal.FormatForXML(rs("Manufacturer") & "") & "</Manufacturer>" & myline
+                    strSQL = strSQL & "       <Name>" & myGlobal.FormatForXML(rs("Name") & "") & "</Name>" & myline
                     strSQL = strSQL & "       <weightlbs>" & rs("weightlbs") & "</weightlbs>" & myline
                     strSQL = strSQL & "       <weightgn>" & rs("weightgn") & "</weightgn>" & myline
                     strSQL = strSQL & "       <Price>" & rs("Price") & "</Price>" & myline
-                    strSQL = strSQL & "       <Notes>" & rs("Notes") & "</Notes>" & myline
+                    strSQL = strSQL & "       <Notes>" & myGlobal.FormatForXML(rs("Notes") & "") & "</Notes>" & myline
                     strSQL = strSQL & "       <ePPP>" & rs("ePPP") & "</ePPP>" & myline
                     strSQL = strSQL & "   </General_Powder>" & myline
                 End While
@@ -147,10 +150,6 @@ Namespace LoadersClass
                 mydb = Nothing
 
                 strSQL = strSQL & "</Inventory>" & myline
-                ' Escaping runs once, over the finished text. The markup built here contains no
-                ' ampersands, so only field values change. For example, "A&B" is written as
-                ' "A&amp;B", and InnerText reads it back as "A&B".
-                strSQL = Replace(strSQL, "&", "&amp;")
                 myfile = New BSFileSystem
                 myfile.DeleteFile(strPath)
                 myfile.OutPutToFile(strPath, strSQL)
@@ -220,6 +219,7 @@ Namespace LoadersClass
 
                 Dim mydb As New BSDatabase
                 Dim myfile As BSFileSystem
+                Dim myGlobal As New GlobalFunctions
 
                 mydb.ConnectDB()
                 strSQL = "SELECT Manufacturer,sName,sCharge,sType,PowderName from List_SG_Bushing_Powder"
@@ -233,11 +233,11 @@ Namespace LoadersClass
                 While rs.Read
 
                     strSQL = strSQL & "   <List_SG_Bushing_Powder>" & myline
-                    strSQL = strSQL & "       <Manufacturer>" & rs("Manufacturer") & "</Manufacturer>" & myline
-                    strSQL = strSQL & "       <sName>" & rs("sName") & "</sName>" & myline
-                    strSQL = strSQL & "       <sCharge>" & rs("sCharge") & "</sCharge>" & myline
-                    strSQL = strSQL & "       <sType>" & rs("sType") & "</sType>" & myline
-                    strSQL = strSQL & "       <PowderName>" & rs("PowderName") & "</PowderName>" & myline
+                    strSQL = strSQL & "       <Manufacturer>" & myGlobal.FormatForXML(rs("Manufacturer") & "") & "</Manufacturer>" & myline
+                    strSQL = strSQL & "       <sName>" & myGlobal.FormatForXML(rs("sName") & "") & "</sName>" & myline
+                    strSQL = strSQL & "       <sCharge>" & myGlobal.FormatForXML(rs("sCharge") & "") & "</sCharge>" & myline
+                    strSQL = strSQL & "       <sType>" & myGlobal.FormatForXML(rs("sType") & "") & "</sType>" & myline
+                    strSQL = strSQL & "       <PowderName>" & myGlobal.FormatForXML(rs("PowderName") & "") & "</PowderName>" & myline
                     strSQL = strSQL & "   </List_SG_Bushing_Powder>" & myline
 
                 End While
@@ -248,7 +248,6 @@ Namespace LoadersClass
                 mydb = Nothing
 
                 strSQL = strSQL & "</Inventory>" & myline
-                strSQL = Replace(strSQL, "&", "&amp;")
                 myfile = New BSFileSystem
                 myfile.DeleteFile(strPath)
                 myfile.OutPutToFile(strPath, strSQL)
@@ -315,6 +314,7 @@ Namespace LoadersClass
 
                 Dim mydb As New BSDatabase
                 Dim myfile As BSFileSystem
+                Dim myGlobal As New GlobalFunctions
 
                 mydb.ConnectDB()
                 strSQL = "SELECT Manufacturer,sName,sCharge,sType from List_SG_Bushing_Shot"
@@ -328,10 +328,10 @@ Namespace LoadersClass
                 While rs.Read
 
                     strSQL = strSQL & "   <List_SG_Bushing_Shot>" & myline
-                    strSQL = strSQL & "       <Manufacturer>" & rs("Manufacturer") & "</Manufacturer>" & myline
-                    strSQL = strSQL & "       <sName>" & rs("sName") & "</sName>" & myline
-                    strSQL = strSQL & "       <sCharge>" & rs("sCharge") & "</sCharge>" & myline
-                    strSQL = strSQL & "       <sType>" & rs("sType") & "</sType>" & myline
+                    strSQL = strSQL & "       <Manufacturer>" & myGlobal.FormatForXML(rs("Manufacturer") & "") & "</Manufacturer>" & myline
+                    strSQL = strSQL & "       <sName>" & myGlobal.FormatForXML(rs("sName") & "") & "</sName>" & myline
+                    strSQL = strSQL & "       <sCharge>" & myGlobal.FormatForXML(rs("sCharge") & "") & "</sCharge>" & myline
+                    strSQL = strSQL & "       <sType>" & myGlobal.FormatForXML(rs("sType") & "") & "</sType>" & myline
                     strSQL = strSQL & "   </List_SG_Bushing_Shot>" & myline
 
                 End While
@@ -342,7 +342,6 @@ Namespace LoadersClass
                 mydb = Nothing
 
                 strSQL = strSQL & "</Inventory>" & myline
-                strSQL = Replace(strSQL, "&", "&amp;")
                 myfile = New BSFileSystem
                 myfile.DeleteFile(strPath)
                 myfile.OutPutToFile(strPath, strSQL)

@@ -9,12 +9,12 @@ Public Class InventoryXmlTests
     <Fact>
     Public Sub Powder_ExportedThenImportedIntoAnotherDatabase()
         Dim sFile As String = Path.Combine(FreshDatabase(), "powder.xml")
-        Exec("INSERT INTO General_Powder(Manufacturer,Name,weightlbs,weightgn,Price,Notes,ePPP) VALUES('Hodgdon''s','H4350',8,56000,250.5,'A&B',0.004)",
+        Exec("INSERT INTO General_Powder(Manufacturer,Name,weightlbs,weightgn,Price,Notes,ePPP) VALUES('Hodgdon''s','H4350',8,56000,250.5,'A&B <1%',0.004)",
              "INSERT INTO General_Powder(Manufacturer,Name,weightlbs,weightgn,Price,Notes,ePPP) VALUES('IMR','4064',1,7000,40,'',0.006)")
         Inventory.XML_Generate_Powder_Export(sFile)
         FreshDatabase()
         Inventory.XML_Generate_Powder_Import(sFile)
-        Assert.Equal({"Hodgdon's|H4350|8|56000|250.5|A&B|0.004", "IMR|4064|1|7000|40||0.006"},
+        Assert.Equal({"Hodgdon's|H4350|8|56000|250.5|A&B <1%|0.004", "IMR|4064|1|7000|40||0.006"},
                      Rows("SELECT Manufacturer,Name,weightlbs,weightgn,Price,Notes,ePPP from General_Powder order by ID"))
     End Sub
 
@@ -32,12 +32,12 @@ Public Class InventoryXmlTests
     <Fact>
     Public Sub PowderBushings_ExportedThenImportedIntoAnotherDatabase()
         Dim sFile As String = Path.Combine(FreshDatabase(), "bushings.xml")
-        Exec("INSERT INTO List_SG_Bushing_Powder(Manufacturer,sName,sCharge,sType,PowderName) VALUES('Lee''s','30','18 & 19','Bar','Clays & more')")
+        Exec("INSERT INTO List_SG_Bushing_Powder(Manufacturer,sName,sCharge,sType,PowderName) VALUES('Lee''s','30','18 & 19','Bar <1','Clays & more')")
         Inventory.XML_Generate_Bushings_Powder_Export(sFile)
         FreshDatabase()
         Inventory.XML_Generate_Bushings_Powder_Import(sFile)
         Inventory.XML_Generate_Bushings_Powder_Import(sFile)
-        Assert.Equal({"Lee's|30|18 & 19|Bar|Clays & more"}, Rows("SELECT Manufacturer,sName,sCharge,sType,PowderName from List_SG_Bushing_Powder"))
+        Assert.Equal({"Lee's|30|18 & 19|Bar <1|Clays & more"}, Rows("SELECT Manufacturer,sName,sCharge,sType,PowderName from List_SG_Bushing_Powder"))
     End Sub
 
     <Fact>
