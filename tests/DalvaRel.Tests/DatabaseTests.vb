@@ -111,7 +111,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub XmlText_IsEscapedAndBackAsItWas()
-        Assert.Equal("A &amp; B's", MyGlobal.FormatForXML("A & B's"))
+        Assert.Equal("A &amp; B's &lt;1", MyGlobal.FormatForXML("A & B's <1"))
         Assert.Equal("A & B's", MyGlobal.FormatFromXML("A &amp; B's"))
     End Sub
 
